@@ -1,0 +1,6 @@
+''' <summary>
+''' Screen of the analysis stage: frmPrincipal gives it only a Name and a Text.
+''' </summary>
+Public Class usrConciliacionCobranza
+    Inherits UserControl
+End Class
