@@ -515,7 +515,7 @@ Module Variables
         Dim smtp_account As New System.Net.Mail.SmtpClient
         Dim Adjunto As New System.Net.Mail.Attachment(Ruta_Archivo_pdf)
         smtp_account.Credentials = New System.Net.NetworkCredential("<SMTP_USUARIO>", "<SMTP_CONTRASENA>")
-        smtp_account.Host = "172.20.2.32"
+        smtp_account.Host = My.Settings.ServidorCorreo
         smtp_account.Port = "25"
 
         If correo_cliente <> "" And IsValidEmail(correo_cliente) Then

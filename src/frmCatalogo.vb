@@ -177,12 +177,12 @@ Public Class frmCatalogo
         End Try
     End Function
     Public Function obtener_archivos_konesh(ByVal tipo As String)
-        Dim urlAddress As String = String.Format("http://203.0.113.10:8090/CFDPortalWs/getDocumento?rfcemisor={0}&serie={1}&folio={2}&tipo={3}", empresa.RFCEmpresa, serieNota, NumeroNota, UCase(tipo))
+        Dim urlAddress As String = String.Format("http://{4}:8090/CFDPortalWs/getDocumento?rfcemisor={0}&serie={1}&folio={2}&tipo={3}", empresa.RFCEmpresa, serieNota, NumeroNota, UCase(tipo), My.Settings.ServidorKonesh)
         Dim request As System.Net.HttpWebRequest = System.Net.HttpWebRequest.Create(urlAddress)
         request.Method = "GET"
         ' The timeout is in milliseconds: 3600000 is one hour per request.
         request.Timeout = 3600000
-        urlAddress = String.Format("http://203.0.113.10:8090/CFDPortalWs/getDocumento?rfcemisor={0}&serie={1}&folio={2}&tipo={3}", empresa.RFCEmpresa, serieNota, NumeroNota, UCase(tipo))
+        urlAddress = String.Format("http://{4}:8090/CFDPortalWs/getDocumento?rfcemisor={0}&serie={1}&folio={2}&tipo={3}", empresa.RFCEmpresa, serieNota, NumeroNota, UCase(tipo), My.Settings.ServidorKonesh)
         request = System.Net.HttpWebRequest.Create(urlAddress)
         request.Method = "GET"
         request.Timeout = 3600000

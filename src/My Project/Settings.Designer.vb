@@ -52,6 +52,24 @@ Namespace My
                 Return CType(Me("MellaLin_wsCreditos_Service1"),String)
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>  _
+        Public ReadOnly Property ServidorCorreo() As String
+            Get
+                Return CType(Me("ServidorCorreo"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>  _
+        Public ReadOnly Property ServidorKonesh() As String
+            Get
+                Return CType(Me("ServidorKonesh"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
