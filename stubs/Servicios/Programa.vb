@@ -3,7 +3,8 @@
 ' operation is the first element of the request's Body; its parameters are read with the types of
 ' the program's own proxy method, the Shared method of the same name in the class Welridor,
 ' Factura or Creditos computes the answer from datos.xml, and the answer is written with the
-' proxy's return type. Saving calls change the data in memory for the later calls.
+' proxy's return type. Saving calls change the data in memory for the later calls. The same
+' listener answers, on port 8090, the e-invoice portal's document downloads (Portal.vb).
 Imports System.IO
 Imports System.Net
 Imports System.Reflection
@@ -29,12 +30,17 @@ Module Programa
         Datos.ReadXml(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "datos.xml"))
         Dim escucha As New HttpListener
         escucha.Prefixes.Add("http://127.0.0.1:8085/")
+        escucha.Prefixes.Add("http://127.0.0.1:8090/")
         escucha.Start()
         Console.WriteLine("Servicios en http://127.0.0.1:8085/")
         Do
             Dim contexto As HttpListenerContext = escucha.GetContext()
             Try
-                Atender(contexto)
+                If contexto.Request.Url.AbsolutePath = "/CFDPortalWs/getDocumento" Then
+                    Portal.getDocumento(contexto)
+                Else
+                    Atender(contexto)
+                End If
             Catch ex As Exception
                 Console.WriteLine(ex.ToString)
             End Try
