@@ -150,6 +150,7 @@ Public Class usrConciliacionVales
                     lblEstatus.Text = row.Cells("CUENTA").Value
                     dgResultados.DataSource = Nothing
                     dg.Columns.Clear()
+                    Exit For
                 End If
             Next
         End If

@@ -45,7 +45,7 @@ Namespace SIO8Plantillas
 
         Private Shared Function Datos() As DataSet
             Dim ds As New DataSet
-            ds.ReadXml(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "datos.xml"))
+            ds.ReadXml(System.IO.Path.Combine(System.IO.Path.GetDirectoryName(GetType(frmPrincipal).Assembly.Location), "datos.xml"))
             Return ds
         End Function
 
