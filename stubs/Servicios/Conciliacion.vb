@@ -79,8 +79,8 @@ Partial Public Class Welridor
             m("Descripcion") = e.Descripcion
             m("Cod_Transaccion") = e.Cod_Transaccion
             m("Sucursal") = e.Sucursal
-            m("Depositos") = Importe(e.Depositos)
-            m("Retiros") = Importe(e.Retiros)
+            m("Depositos") = Importe(e.Depositos).ToString(CultureInfo.InvariantCulture)
+            m("Retiros") = Importe(e.Retiros).ToString(CultureInfo.InvariantCulture)
             m("Saldo") = e.Saldo
             m("Movimiento") = e.Movimiento
             m("Descripcion_Detallada") = e.Descripcion_Detallada
