@@ -8,10 +8,6 @@ Imports System.Globalization
 
 Partial Public Class Welridor
 
-    Public Shared Function Importe(ByVal texto As Object) As Decimal
-        Return Decimal.Parse(CStr(texto), CultureInfo.InvariantCulture)
-    End Function
-
     Private Shared Function Cifra(ByVal valor As Decimal) As String
         Return valor.ToString("0.00", CultureInfo.InvariantCulture)
     End Function
@@ -29,14 +25,14 @@ Partial Public Class Welridor
         Return Notas(intZona, letra).Select(Function(f) CInt(f("dblNota"))).DefaultIfEmpty(0).Max + 1
     End Function
 
-    Private Shared Function Registro(ByVal existe As Boolean, Optional ByVal siguiente As Integer = 0) As wsWelridor.clsqryEXCC2020_ValidacionRegistro()
+    Private Shared Function RegistroNota(ByVal existe As Boolean, Optional ByVal siguiente As Integer = 0) As wsWelridor.clsqryEXCC2020_ValidacionRegistro()
         Return {New wsWelridor.clsqryEXCC2020_ValidacionRegistro With {.ExisteRegistro = If(existe, 1, 0), .NotaSiguiente = siguiente}}
     End Function
 
     ''' <summary>
     ''' A new row of the table, its columns named as the properties of valores.
     ''' </summary>
-    Private Shared Sub Agregar(ByVal tabla As String, ByVal valores As Object)
+    Private Shared Sub AgregarFila(ByVal tabla As String, ByVal valores As Object)
         Dim fila As DataRow = Datos.Tables(tabla).NewRow
         For Each propiedad As Reflection.PropertyInfo In valores.GetType.GetProperties
             Dim valor As Object = propiedad.GetValue(valores)
@@ -45,12 +41,12 @@ Partial Public Class Welridor
         Datos.Tables(tabla).Rows.Add(fila)
     End Sub
 
-    Public Shared Function Estacion(ByVal intEstacion As Object) As DataRow
+    Public Shared Function EstacionDe(ByVal intEstacion As Object) As DataRow
         Return Filas("Estacion", Function(f) f("ID") = CStr(intEstacion)).FirstOrDefault
     End Function
 
-    Public Shared Function Emisor(ByVal intEstacion As Object) As DataRow
-        Dim est As DataRow = Estacion(intEstacion)
+    Public Shared Function EmisorDe(ByVal intEstacion As Object) As DataRow
+        Dim est As DataRow = EstacionDe(intEstacion)
         Return If(est Is Nothing, Nothing, Filas("Empresa", Function(f) f("NoEmpresa") = est("NoEmpresa")).First)
     End Function
 
@@ -78,12 +74,12 @@ Partial Public Class Welridor
     ''' </summary>
     Public Shared Function qryEXCC2020_FacturasEnc(ByVal intzona As Integer, ByVal strLetrafolio As String, ByVal dblFactura As String, ByVal lngCliente As Integer, ByVal intArea As Integer, ByVal intDepto As Integer) As wsWelridor.clsqryEXCC2020_FacturasEnc()
         Return Filas("Factura", Function(f) f("LetraFolio") = strLetrafolio AndAlso f("Factura") = dblFactura AndAlso CInt(f("lngCliente")) = lngCliente AndAlso
-                                              CInt(Emisor(f("intEstacion"))("IntZona")) = intzona).
+                                              CInt(EmisorDe(f("intEstacion"))("IntZona")) = intzona).
             Select(Function(f) New wsWelridor.clsqryEXCC2020_FacturasEnc With {.dblTotal = f("Total"), .dblMontoSaldado = Cifra(Importe(f("Total")) - Importe(f("Saldo"))), .datFecha = f("Fecha")}).ToArray
     End Function
 
     Public Shared Function qryEXCC2020_ValidacionRegistro(ByVal intzona As Integer, ByVal strLetraFolio As String, ByVal dblNota As String, ByVal intEstacion As String) As wsWelridor.clsqryEXCC2020_ValidacionRegistro()
-        Return Registro(Notas(intzona, strLetraFolio, dblNota, intEstacion).Count > 0, Siguiente(intzona, strLetraFolio))
+        Return RegistroNota(Notas(intzona, strLetraFolio, dblNota, intEstacion).Count > 0, Siguiente(intzona, strLetraFolio))
     End Function
 
     ''' <summary>
@@ -91,10 +87,10 @@ Partial Public Class Welridor
     ''' </summary>
     Public Shared Function qryEXCC2020_GuardaEncabezado(ByVal intZona As Integer, ByVal dblNota As Integer, ByVal intEstacion As Integer, ByVal lngCliente As Integer, ByVal intArea As Integer, ByVal intDepto As Integer, ByVal dblFactura As Integer, ByVal datFecha As Date, ByVal intTipoNota As Integer, ByVal strConcepto As String, ByVal dblSubtotal As Decimal, ByVal dblIVANota As Decimal, ByVal dblMontoNota As Decimal, ByVal strCantidadLetra As String, ByVal strUsuario As String, ByVal strMaquina As String, ByVal TipoCte As Integer, ByVal strLetraFactura As String, ByVal strNoEntrada As String) As wsWelridor.clsqryEXCC2020_ValidacionRegistro()
         Dim letra As String = Serie(intZona)
-        If letra = "" OrElse Notas(intZona, letra, dblNota, intEstacion).Count > 0 Then Return Registro(False)
-        Agregar("Nota", New With {.IntZona = intZona, .Letra = letra, dblNota, intEstacion, lngCliente, intArea, intDepto, strLetraFactura, dblFactura, datFecha, intTipoNota, strConcepto,
+        If letra = "" OrElse Notas(intZona, letra, dblNota, intEstacion).Count > 0 Then Return RegistroNota(False)
+        AgregarFila("Nota", New With {.IntZona = intZona, .Letra = letra, dblNota, intEstacion, lngCliente, intArea, intDepto, strLetraFactura, dblFactura, datFecha, intTipoNota, strConcepto,
                                   dblSubtotal, dblIVANota, dblMontoNota, strCantidadLetra, strUsuario, strMaquina, TipoCte, strNoEntrada, .UUID = ""})
-        Return Registro(True, Siguiente(intZona, letra))
+        Return RegistroNota(True, Siguiente(intZona, letra))
     End Function
 
     Public Shared Function qryEXCC2020_EliminaDetalle(ByVal intZona As Integer, ByVal dblNota As Integer, ByVal intEstacion As Integer, ByVal strLetraFolio As String) As wsWelridor.clsqryEXCC2020_ValidacionRegistro()
@@ -102,21 +98,21 @@ Partial Public Class Welridor
             fila.Delete()
         Next
         Datos.Tables("NotaDetalle").AcceptChanges()
-        Return Registro(Notas(intZona, strLetraFolio, dblNota, intEstacion).Count > 0)
+        Return RegistroNota(Notas(intZona, strLetraFolio, dblNota, intEstacion).Count > 0)
     End Function
 
     Public Shared Function qryEXCC2020_GuardaDetalle(ByVal intZona As Integer, ByVal dblNota As Integer, ByVal intEstacion As Integer, ByVal intTipoNota As Integer, ByVal intPartida As Integer, ByVal dblCantidad As Integer, ByVal intProducto As Integer, ByVal dblPrecio As Double, ByVal dblPtajeIVA As Double, ByVal dblMontoIVA As Double, ByVal strLF As String, ByVal dblFactura As Double) As wsWelridor.clsqryEXCC2020_ValidacionRegistro()
-        If Notas(intZona, strLF, dblNota, intEstacion).Count = 0 Then Return Registro(False)
-        Agregar("NotaDetalle", New With {.IntZona = intZona, .Letra = strLF, dblNota, intEstacion, intTipoNota, intPartida, dblCantidad, intProducto, .dblPrecio = CDec(dblPrecio),
+        If Notas(intZona, strLF, dblNota, intEstacion).Count = 0 Then Return RegistroNota(False)
+        AgregarFila("NotaDetalle", New With {.IntZona = intZona, .Letra = strLF, dblNota, intEstacion, intTipoNota, intPartida, dblCantidad, intProducto, .dblPrecio = CDec(dblPrecio),
                                          dblPtajeIVA, .dblMontoIVA = CDec(dblMontoIVA), dblFactura})
-        Return Registro(True)
+        Return RegistroNota(True)
     End Function
 
     Public Shared Function qryEXCC2020_GuardaMovimientosDetalle(ByVal intZona As Integer, ByVal consec As Double, ByVal par As Integer, ByVal emp As Integer, ByVal est As Integer, ByVal cte As Integer, ByVal area As Integer, ByVal dep As Integer, ByVal cyc As String, ByVal monto As Decimal, ByVal fecha As Date, ByVal numdocto As Double, ByVal moneda As Integer, ByVal banco As String, ByVal ref As String, ByVal letrafolio As String, ByVal fact As Integer, ByVal tc As Double, ByVal car As String, ByVal tipod As String, ByVal strUsuario As String, ByVal strMAquina As String) As wsWelridor.clsqryEXCC2020_ValidacionRegistro()
-        If FacturaDe(est, letrafolio, fact) Is Nothing Then Return Registro(False)
-        Agregar("MovimientoNota", New With {.IntZona = intZona, consec, par, emp, est, cte, area, dep, cyc, monto, fecha, numdocto, moneda, banco, ref, letrafolio, fact, tc, car, tipod,
+        If FacturaDe(est, letrafolio, fact) Is Nothing Then Return RegistroNota(False)
+        AgregarFila("MovimientoNota", New With {.IntZona = intZona, consec, par, emp, est, cte, area, dep, cyc, monto, fecha, numdocto, moneda, banco, ref, letrafolio, fact, tc, car, tipod,
                                             strUsuario, .strMaquina = strMAquina, .MS = 0D})
-        Return Registro(True)
+        Return RegistroNota(True)
     End Function
 
     ''' <summary>
@@ -124,13 +120,13 @@ Partial Public Class Welridor
     ''' </summary>
     Public Shared Function qryEXCC2020_UpdateMovimientosDetalle(ByVal intZona As Integer, ByVal dblNota As Double, ByVal intEstacion As Integer, ByVal MS As Double, ByVal Letrafolio As String) As wsWelridor.clsqryEXCC2020_ValidacionRegistro()
         Dim nota As DataRow = Notas(intZona, Letrafolio, CStr(dblNota), CStr(intEstacion)).FirstOrDefault
-        If nota Is Nothing Then Return Registro(False)
+        If nota Is Nothing Then Return RegistroNota(False)
         Dim mov As DataRow = Movimiento(nota)
         Dim fac As DataRow = FacturaDe(intEstacion, nota("strLetraFactura"), nota("dblFactura"))
-        If mov Is Nothing OrElse fac Is Nothing Then Return Registro(False)
+        If mov Is Nothing OrElse fac Is Nothing Then Return RegistroNota(False)
         mov("MS") = Cifra(CDec(MS))
         fac("Saldo") = Cifra(Importe(fac("Saldo")) - CDec(MS))
-        Return Registro(True)
+        Return RegistroNota(True)
     End Function
 
     Public Shared Function Movimiento(ByVal nota As DataRow) As DataRow
@@ -148,9 +144,9 @@ Partial Public Class Welridor
     ''' </summary>
     Public Shared Function qryEXCC2020_Layout_NotasCred(ByVal intZona As Integer, ByVal dblNota As Double, ByVal Serie As String, ByVal intEstacion As Integer) As wsWelridor.clsqryEXCC2020_ValidacionRegistro()
         Dim nota As DataRow = Notas(intZona, Serie, CStr(dblNota), CStr(intEstacion)).FirstOrDefault
-        If nota Is Nothing OrElse Detalle(nota).Count = 0 OrElse Movimiento(nota) Is Nothing Then Return Registro(False)
+        If nota Is Nothing OrElse Detalle(nota).Count = 0 OrElse Movimiento(nota) Is Nothing Then Return RegistroNota(False)
         If nota("UUID").ToString = "" Then nota("UUID") = Guid.NewGuid.ToString.ToUpper
-        Return Registro(True)
+        Return RegistroNota(True)
     End Function
 
     Public Shared Function qryEXCC2020_ConsultaTipoNota(ByVal intzona As Integer, ByVal intNota As Integer) As wsWelridor.clsqryEXCC2020_ConsultaTipoNota()
@@ -175,6 +171,6 @@ Partial Public Class Welridor
                                            (dblNota = "" OrElse f("dblNota") = dblNota)).
             Select(Function(f) New wsWelridor.clsqryEXCC2020_NotasCredito With {.strletrafolio = f("Letra"), .dblNota = f("dblNota"), .lngCliente = f("lngCliente"), .intEstacion = f("intEstacion"),
                                                                                  .dblMontoNota = f("dblMontoNota"), .NombreCliente = Filas("Cliente", Function(c) c("lngCliente") = f("lngCliente")).First()("NombreCliente"),
-                                                                                 .NombreEstacion = Estacion(f("intEstacion"))("NOMBRE")}).ToArray
+                                                                                 .NombreEstacion = EstacionDe(f("intEstacion"))("NOMBRE")}).ToArray
     End Function
 End Class

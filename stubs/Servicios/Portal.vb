@@ -11,7 +11,7 @@ Module Portal
     Public Sub getDocumento(ByVal contexto As HttpListenerContext)
         Dim pide As Specialized.NameValueCollection = contexto.Request.QueryString
         Dim nota As DataRow = Filas("Nota", Function(f) f("Letra") = pide("serie") AndAlso f("dblNota") = pide("folio") AndAlso f("UUID").ToString <> "" AndAlso
-                                               Welridor.Emisor(f("intEstacion"))("RFCEmpresa") = pide("rfcemisor")).FirstOrDefault
+                                               Welridor.EmisorDe(f("intEstacion"))("RFCEmpresa") = pide("rfcemisor")).FirstOrDefault
         Dim bytes As Byte() = {}
         If nota IsNot Nothing Then
             bytes = If(pide("tipo") = "PDF", Pdf(nota), Text.Encoding.UTF8.GetBytes(Xml(nota).ToString))
@@ -31,7 +31,7 @@ Module Portal
     ''' stamp.
     ''' </summary>
     Private Function Xml(ByVal nota As DataRow) As XElement
-        Dim emisor As DataRow = Welridor.Emisor(nota("intEstacion"))
+        Dim emisor As DataRow = Welridor.EmisorDe(nota("intEstacion"))
         Dim movimiento As DataRow = Welridor.Movimiento(nota)
         Return <Comprobante xmlns="http://www.sat.gob.mx/cfd/3" version="3.2" serie=<%= nota("Letra") %> folio=<%= nota("dblNota") %> fecha=<%= nota("datFecha") %>
                    tipoDeComprobante="egreso" formaDePago="PAGO EN UNA SOLA EXHIBICION" metodoDePago=<%= movimiento("ref") %> NumCtaPago=<%= movimiento("banco") %>
@@ -56,7 +56,7 @@ Module Portal
     ''' A one-page PDF with the note's text in Helvetica.
     ''' </summary>
     Private Function Pdf(ByVal nota As DataRow) As Byte()
-        Dim emisor As DataRow = Welridor.Emisor(nota("intEstacion"))
+        Dim emisor As DataRow = Welridor.EmisorDe(nota("intEstacion"))
         Dim lineas As New List(Of String) From {
             "NOTA DE CREDITO " & nota("Letra") & "-" & nota("dblNota") & "   Fecha: " & nota("datFecha"),
             emisor("NombreEmpresa") & "   RFC: " & emisor("RFCEmpresa"),
