@@ -26,7 +26,21 @@ Module Programa
         {"wsCreditos", {GetType(wsCreditos.Service1), GetType(Creditos)}}}
 
     Sub Main(ByVal args As String())
-        Datos.ReadXml(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "datos.xml"))
+        ' Read by hand: each element under the root is a row of the table of its name, its children
+        ' the columns. ReadXml would infer a nested table where a column is named as its table
+        ' (Estatus, Factura).
+        Dim documento As New XmlDocument
+        documento.Load(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "datos.xml"))
+        For Each elemento As XmlElement In documento.DocumentElement.ChildNodes.OfType(Of XmlElement)
+            If Not Datos.Tables.Contains(elemento.Name) Then Datos.Tables.Add(elemento.Name)
+            Dim tabla As DataTable = Datos.Tables(elemento.Name)
+            Dim fila As DataRow = tabla.NewRow
+            For Each campo As XmlElement In elemento.ChildNodes.OfType(Of XmlElement)
+                If Not tabla.Columns.Contains(campo.Name) Then tabla.Columns.Add(campo.Name)
+                fila(campo.Name) = campo.InnerText
+            Next
+            tabla.Rows.Add(fila)
+        Next
         Dim escucha As New HttpListener
         escucha.Prefixes.Add("http://127.0.0.1:8085/")
         escucha.Start()
