@@ -88,7 +88,7 @@ Partial Public Class Welridor
     ''' and the entry type, 0 for Debe and 1 for Haber.
     ''' </summary>
     Public Shared Function qrySIO_App_CargaPolizasExternas(ByVal intzona As Integer, ByVal intestacion As Integer, ByVal strTipopoliza As String, ByVal fecha_inicial As Date, ByVal fecha_final As Date) As wsWelridor.clsqrySIO_App_CargaPolizasExternas()
-        Return Lineas(intestacion, strTipopoliza, fecha_inicial, fecha_final).OrderBy(Function(f) f("Poliza")).Select(Function(f) New wsWelridor.clsqrySIO_App_CargaPolizasExternas With {
+        Return Lineas(intestacion, strTipopoliza, fecha_inicial, fecha_final).GroupBy(Function(f) f("Poliza")).SelectMany(Function(g) g).Select(Function(f) New wsWelridor.clsqrySIO_App_CargaPolizasExternas With {
             .TipoPoliza = f("Tipo"), .Poliza = f("Poliza"), .Fecha = Format(Dia(f("Fecha")), "yyyyMMdd"), .Cuentacontable = f("CuentaContable"),
             .Cantidad = Texto(Importe(f("Debe")) + Importe(f("Haber"))), .TipoAsiento = If(Importe(f("Debe")) = 0, "1", "0"),
             .Referencia = f("Referencia"), .Concepto = f("Descripcion"), .depto = f("Depto")}).ToArray
