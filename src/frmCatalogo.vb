@@ -226,8 +226,8 @@ Public Class frmCatalogo
     End Sub
 
     ''' <summary>
-    ''' Writing cells inside recorrer_grid raises this event again. The recursion stops because the
-    ''' cleared rows no longer match the condition.
+    ''' recorrer_grid writes its cells with this handler detached, so they don't raise it again
+    ''' while the other flags of the row are still set.
     ''' </summary>
     Private Sub dgResultados_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgResultados.CellValueChanged
         recorrer_grid()
@@ -239,9 +239,11 @@ Public Class frmCatalogo
                 ' all three and paints the row salmon, so that row is skipped when sending.
                 If (dgr.Cells("ENVIO").Value = True And dgr.Cells("AVISO").Value = True) Or (dgr.Cells("ENVIO").Value = True And dgr.Cells("SUSP").Value = True) Or (dgr.Cells("AVISO").Value = True And dgr.Cells("SUSP").Value = True) _
                     Or (dgr.Cells("ENVIO").Value = True And dgr.Cells("AVISO").Value = True And dgr.Cells("SUSP").Value = True) Then
+                    RemoveHandler dgResultados.CellValueChanged, AddressOf dgResultados_CellValueChanged
                     dgr.Cells("ENVIO").Value = False
                     dgr.Cells("AVISO").Value = False
                     dgr.Cells("SUSP").Value = False
+                    AddHandler dgResultados.CellValueChanged, AddressOf dgResultados_CellValueChanged
                     dgr.DefaultCellStyle.BackColor = Color.LightSalmon
                 Else
                     dgr.DefaultCellStyle.BackColor = Color.White

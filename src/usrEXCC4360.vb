@@ -34,6 +34,7 @@ Public Class usrEXCC4360
 
     Public Sub limpiar()
         Variables.EXCC4040_lngCliente = 0
+        intestatus = 0
         txtIDEmpresa.Text = "0"
 
 
