@@ -62,11 +62,11 @@ Public Class AntiguedadSaldosTests
                     End Sub)
     End Sub
 
-    Private Function Generar(ByVal s As Sesion) As Sesion
+    ''' <summary>Generar pressed; a failure inside the catalog fails the test.</summary>
+    Private Sub Generar(ByVal s As Sesion)
         s.Boton("Generar")
         If Fallo IsNot Nothing Then Throw New Exception("En el catálogo", Fallo)
-        Return s
-    End Function
+    End Sub
 
     <Fact>
     Public Sub ElCatalogoDevuelveElClienteLaEmpresaYElEstatusElegidos()

@@ -42,15 +42,7 @@ Partial Public Class Welridor
     ''' </summary>
     Private Shared Function Lineas(ByVal intestacion As Integer, ByVal tipo As String, ByVal fecha_inicial As Date, ByVal fecha_final As Date) As IEnumerable(Of DataRow)
         Return Filas("PolizaLinea", Function(f) CInt(f("intEstacion")) = intestacion AndAlso f("Tipo") = Trim(tipo) AndAlso
-                                                Dia(f("Fecha")) >= fecha_inicial.Date AndAlso Dia(f("Fecha")) <= fecha_final.Date).OrderBy(Function(f) Dia(f("Fecha")))
-    End Function
-
-    Private Shared Function Dia(ByVal texto As String) As Date
-        Return Date.ParseExact(texto, "yyyy-MM-dd", Globalization.CultureInfo.InvariantCulture)
-    End Function
-
-    Private Shared Function Importe(ByVal texto As String) As Decimal
-        Return Decimal.Parse(texto, Globalization.CultureInfo.InvariantCulture)
+                                                FechaDato(f("Fecha")) >= fecha_inicial.Date AndAlso FechaDato(f("Fecha")) <= fecha_final.Date).OrderBy(Function(f) FechaDato(f("Fecha")))
     End Function
 
     Private Shared Function Texto(ByVal importe As Decimal) As String
@@ -89,7 +81,7 @@ Partial Public Class Welridor
     ''' </summary>
     Public Shared Function qrySIO_App_CargaPolizasExternas(ByVal intzona As Integer, ByVal intestacion As Integer, ByVal strTipopoliza As String, ByVal fecha_inicial As Date, ByVal fecha_final As Date) As wsWelridor.clsqrySIO_App_CargaPolizasExternas()
         Return Lineas(intestacion, strTipopoliza, fecha_inicial, fecha_final).GroupBy(Function(f) f("Poliza")).SelectMany(Function(g) g).Select(Function(f) New wsWelridor.clsqrySIO_App_CargaPolizasExternas With {
-            .TipoPoliza = f("Tipo"), .Poliza = f("Poliza"), .Fecha = Format(Dia(f("Fecha")), "yyyyMMdd"), .Cuentacontable = f("CuentaContable"),
+            .TipoPoliza = f("Tipo"), .Poliza = f("Poliza"), .Fecha = Format(FechaDato(f("Fecha")), "yyyyMMdd"), .Cuentacontable = f("CuentaContable"),
             .Cantidad = Texto(Importe(f("Debe")) + Importe(f("Haber"))), .TipoAsiento = If(Importe(f("Debe")) = 0, "1", "0"),
             .Referencia = f("Referencia"), .Concepto = f("Descripcion"), .depto = f("Depto")}).ToArray
     End Function
@@ -123,7 +115,7 @@ Partial Public Class Welridor
     ''' A policy is a station's one of a type for a day: its header and its lines share these.
     ''' </summary>
     Private Shared Function MismaPoliza(ByVal f As DataRow, ByVal intEstacion As Integer, ByVal strTipoPoliza As String, ByVal dtmFecha As Date) As Boolean
-        Return CInt(f("intEstacion")) = intEstacion AndAlso f("strTipoPoliza") = strTipoPoliza AndAlso Dia(f("dtmFecha")) = dtmFecha.Date
+        Return CInt(f("intEstacion")) = intEstacion AndAlso f("strTipoPoliza") = strTipoPoliza AndAlso FechaDato(f("dtmFecha")) = dtmFecha.Date
     End Function
 
     ''' <summary>
@@ -153,8 +145,8 @@ Partial Public Class Welridor
     ''' </summary>
     Public Shared Function qryEXCC2130_Upd_RevisaTotalesEnc(ByVal intZona As Integer, ByVal intPeriodo As Integer, ByVal bytMes As Integer) As wsWelridor.clsqryEXCC2020_ValidacionRegistro()
         Dim revisados As Integer = 0
-        For Each enc As DataRow In Encabezados.Rows.Cast(Of DataRow).Where(Function(f) CInt(f("intZona")) = intZona AndAlso Dia(f("dtmFecha")).Year = intPeriodo AndAlso Dia(f("dtmFecha")).Month = bytMes)
-            Dim lineas As List(Of DataRow) = Detalles.Rows.Cast(Of DataRow).Where(Function(d) MismaPoliza(d, enc("intEstacion"), enc("strTipoPoliza"), Dia(enc("dtmFecha")))).ToList
+        For Each enc As DataRow In Encabezados.Rows.Cast(Of DataRow).Where(Function(f) CInt(f("intZona")) = intZona AndAlso FechaDato(f("dtmFecha")).Year = intPeriodo AndAlso FechaDato(f("dtmFecha")).Month = bytMes)
+            Dim lineas As List(Of DataRow) = Detalles.Rows.Cast(Of DataRow).Where(Function(d) MismaPoliza(d, enc("intEstacion"), enc("strTipoPoliza"), FechaDato(enc("dtmFecha")))).ToList
             enc("dblCargos") = Texto(lineas.Where(Function(d) d("intCargo") = "0").Sum(Function(d) Importe(d("dblImporte"))))
             enc("dblAbonos") = Texto(lineas.Where(Function(d) d("intCargo") = "1").Sum(Function(d) Importe(d("dblImporte"))))
             revisados += 1
@@ -173,14 +165,14 @@ Partial Public Class Welridor
         Dim minimo As Integer = {Integer.MinValue, 0, DiasVence, 2 * DiasVence}(Incluir - 1)
         Dim facturas As New List(Of wsWelridor.qryEXCC4040_Sel_Rep_Antiguedad_CtesDet)
         For Each cte As DataRow In Filas("Cliente", Function(c) CInt(c("IntZona")) = intzona AndAlso (intEstatus = 0 OrElse CInt(c("intEstatus")) = intEstatus) AndAlso (lngCliente = 0 OrElse CInt(c("lngCliente")) = lngCliente))
-            For Each fac As DataRow In Filas("Factura", Function(f) f("lngCliente") = cte("lngCliente") AndAlso Dia(f("Fecha")) <= corte AndAlso Importe(f("Saldo")) > 0)
-                Dim atraso As Integer = (corte - Dia(fac("Vence"))).Days
+            For Each fac As DataRow In Filas("Factura", Function(f) f("lngCliente") = cte("lngCliente") AndAlso FechaDato(f("Fecha")) <= corte AndAlso Importe(f("Saldo")) > 0)
+                Dim atraso As Integer = (corte - FechaDato(fac("Vence"))).Days
                 If atraso <= minimo Then Continue For
                 Dim saldo As Decimal = Importe(fac("Saldo"))
                 facturas.Add(New wsWelridor.qryEXCC4040_Sel_Rep_Antiguedad_CtesDet With {
                     .TipoFac = fac("LetraFolio"), .dblFactura = fac("Factura"), .Folio = fac("LetraFolio") & fac("Factura"), .intEstacion = CInt(fac("intEstacion")),
                     .strNombre = Filas("Estacion", Function(e) e("ID") = fac("intEstacion")).First()("NOMBRE"), .lngCliente = CInt(cte("lngCliente")), .strNomcliente = cte("NombreCliente"),
-                    .Fecha = Dia(fac("Fecha")), .Vence = Dia(fac("Vence")), .atraso = atraso, .Total = saldo,
+                    .Fecha = FechaDato(fac("Fecha")), .Vence = FechaDato(fac("Vence")), .atraso = atraso, .Total = saldo,
                     .porVencer = If(atraso <= 0, saldo, 0), .Vencido7 = If(atraso > 0 AndAlso atraso <= DiasVence, saldo, 0),
                     .Vencido14 = If(atraso > DiasVence AndAlso atraso <= 2 * DiasVence, saldo, 0), .VencidoMas15 = If(atraso > 2 * DiasVence, saldo, 0)})
             Next
