@@ -34,13 +34,12 @@ Public Class InicioTests
 
     <Fact>
     Public Sub UnaVersionAnteriorALaMinimaCierraLaVentana()
-        Dim ruta As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "datos.xml")
+        Dim ruta As String = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(SIO8Plantillas.frmPrincipal).Assembly.Location), "datos.xml")
         Dim original As String = IO.File.ReadAllText(ruta)
         Try
             IO.File.WriteAllText(ruta, original.Replace("<VersionMinima>2015.01.01</VersionMinima>", "<VersionMinima>2016.01.01</VersionMinima>"))
             Using s As New Sesion("usuarioa")
-                Assert.False(s.Principal.Visible)
-                Assert.Empty(s.Opciones)
+                Assert.True(s.Principal.IsDisposed)
             End Using
         Finally
             IO.File.WriteAllText(ruta, original)
