@@ -9,19 +9,15 @@ Public Class DepositosTests
     Public Sub AbreDesdePolizaPisoYDesdeCValesConLasEstacionesDeLaVentanaPrincipal()
         Using s As New Sesion("usuarioa")
             Dim vistas As New List(Of String)
-            Dim ver = Sub(f As Form)
-                          Dim d As frmDepositos = f
-                          ' Opened for today, the first station has no deposits: empty grid, zero sums.
-                          vistas.Add(String.Join(",", d.cboEstaciones.Items.Cast(Of DataRowView).Select(Function(r) r("NOMBRE"))) & "|" &
-                                     d.dgResultados.RowCount & "|" & String.Join(",", Sumas(d).Values))
-                          d.Close()
-                      End Sub
+            ' Opened for today, the first station has no deposits: empty grid, zero sums.
+            Dim ver = Sub(d As frmDepositos) vistas.Add(String.Join(",", d.cboEstaciones.Items.Cast(Of DataRowView).Select(Function(r) r("NOMBRE"))) & "|" &
+                                                        d.dgResultados.RowCount & "|" & String.Join(",", Sumas(d).Values))
             s.Opcion("Poliza-Piso")
-            s.Responder(ver)
+            Atender(s, ver)
             s.Boton("Dep V.Vales")
             s.Opcion("Conciliaciones")
             s.Boton("Vales")
-            s.Responder(ver)
+            Atender(s, ver)
             s.Boton("Depositos")
 
             Dim esperada As String = "ESTACION CENTRO,ESTACION NORTE,ESTACION PUERTO|0|" & String.Join(",", Enumerable.Repeat(FormatNumber(0, 2), 7))
@@ -33,25 +29,23 @@ Public Class DepositosTests
     Public Sub ListaLosDepositosDeUnaEstacionEntreDosFechasConLasSumasDeCadaTipo()
         Using s As New Sesion("usuarioa")
             Dim folios As New List(Of String)
-            Dim sumas As New Dictionary(Of String, String)
+            Dim porTipo As New Dictionary(Of String, String)
             s.Opcion("Poliza-Piso")
-            s.Responder(Sub(f)
-                            Dim d As frmDepositos = f
-                            d.cboEstaciones.SelectedValue = "102"
-                            d.dtFecha.Value = #3/1/2025#
-                            d.dtFecha2.Value = #3/15/2025#
-                            Pulsar(d, "Consultar")
-                            folios = d.dgResultados.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("FOLIO").Value)).ToList
-                            sumas = Sumas(d)
-                            d.Close()
-                        End Sub)
+            Atender(s, Sub(d)
+                           d.cboEstaciones.SelectedValue = "102"
+                           d.dtFecha.Value = #3/1/2025#
+                           d.dtFecha2.Value = #3/15/2025#
+                           Pulsar(d, "Consultar")
+                           folios = d.dgResultados.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("FOLIO").Value)).ToList
+                           porTipo = Sumas(d)
+                       End Sub)
             s.Boton("Dep V.Vales")
 
             ' Station 101's deposit and the one of 2025-03-31 are left out.
             Assert.Equal({"1", "2", "3"}, folios)
-            Assert.Equal(FormatNumber(17000, 2), sumas("CHEQUE BTE"))
-            Assert.Equal(FormatNumber(8500.5, 2), sumas("EFECTIVO"))
-            Assert.Equal(FormatNumber(0, 2), sumas("TRANSFERENCIA"))
+            Assert.Equal(FormatNumber(17000, 2), porTipo("CHEQUE BTE"))
+            Assert.Equal(FormatNumber(8500.5, 2), porTipo("EFECTIVO"))
+            Assert.Equal(FormatNumber(0, 2), porTipo("TRANSFERENCIA"))
         End Using
     End Sub
 
@@ -62,27 +56,25 @@ Public Class DepositosTests
             Dim listado As String = ""
             s.Opcion("Conciliaciones")
             s.Boton("Vales")
-            s.Responder(Sub(f)
-                            Dim d As frmDepositos = f
-                            d.cboEstaciones.SelectedValue = "201"
-                            d.dtFecha.Value = #4/10/2025#
-                            d.dtFecha2.Value = #4/10/2025#
-                            Pulsar(d, "Consultar")
-                            antes = CDec(Sumas(d)("TRANSFERENCIA"))
-                            d.cboTipoDeposito.SelectedItem = "TRANSFERENCIA"
-                            d.dtFechaDeposito.Value = #4/10/2025#
-                            d.txtConcepto.Text = "VALES PUERTO"
-                            d.txtImporte.Text = "1234.50"
-                            d.txtObservacion.Text = "PRUEBA"
-                            d.txtFolioTransferencia.Text = "TR-77"
-                            d.txtCuentaOrigen.Text = "0099887766"
-                            d.txtBanco.Text = "HSBC"
-                            Pulsar(d, "Guardar")
-                            Dim ultima As DataGridViewRow = d.dgResultados.Rows(d.dgResultados.RowCount - 1)
-                            listado = String.Join("|", ultima.Cells.Cast(Of DataGridViewCell).Skip(1).Select(Function(c) c.Value))
-                            despues = CDec(Sumas(d)("TRANSFERENCIA"))
-                            d.Close()
-                        End Sub)
+            Atender(s, Sub(d)
+                           d.cboEstaciones.SelectedValue = "201"
+                           d.dtFecha.Value = #4/10/2025#
+                           d.dtFecha2.Value = #4/10/2025#
+                           Pulsar(d, "Consultar")
+                           antes = CDec(Sumas(d)("TRANSFERENCIA"))
+                           d.cboTipoDeposito.SelectedItem = "TRANSFERENCIA"
+                           d.dtFechaDeposito.Value = #4/10/2025#
+                           d.txtConcepto.Text = "VALES PUERTO"
+                           d.txtImporte.Text = "1234.50"
+                           d.txtObservacion.Text = "PRUEBA"
+                           d.txtFolioTransferencia.Text = "TR-77"
+                           d.txtCuentaOrigen.Text = "0099887766"
+                           d.txtBanco.Text = "HSBC"
+                           Pulsar(d, "Guardar")
+                           Dim ultima As DataGridViewRow = d.dgResultados.Rows(d.dgResultados.RowCount - 1)
+                           listado = String.Join("|", ultima.Cells.Cast(Of DataGridViewCell).Skip(1).Select(Function(c) c.Value))
+                           despues = CDec(Sumas(d)("TRANSFERENCIA"))
+                       End Sub)
             s.Boton("Depositos")
 
             Assert.Contains(s.Mensajes, Function(m) m.StartsWith("Deposito capturado! Folio "))
@@ -96,25 +88,37 @@ Public Class DepositosTests
         Using s As New Sesion("usuarioa")
             Dim antes, despues As Integer
             s.Opcion("Poliza-Piso")
-            s.Responder(Sub(f)
-                            Dim d As frmDepositos = f
-                            d.cboEstaciones.SelectedValue = "201"
-                            d.dtFecha.Value = #4/10/2025#
-                            d.dtFecha2.Value = #4/10/2025#
-                            d.dtFechaDeposito.Value = #4/10/2025#
-                            Pulsar(d, "Consultar")
-                            antes = d.dgResultados.RowCount
-                            d.txtImporte.Text = "mil"
-                            Pulsar(d, "Guardar")
-                            Pulsar(d, "Consultar")
-                            despues = d.dgResultados.RowCount
-                            d.Close()
-                        End Sub)
+            Atender(s, Sub(d)
+                           d.cboEstaciones.SelectedValue = "201"
+                           d.dtFecha.Value = #4/10/2025#
+                           d.dtFecha2.Value = #4/10/2025#
+                           d.dtFechaDeposito.Value = #4/10/2025#
+                           Pulsar(d, "Consultar")
+                           antes = d.dgResultados.RowCount
+                           d.txtImporte.Text = "mil"
+                           Pulsar(d, "Guardar")
+                           Pulsar(d, "Consultar")
+                           despues = d.dgResultados.RowCount
+                       End Sub)
             s.Boton("Dep V.Vales")
 
             Assert.Contains("Importe Invalido!", s.Mensajes)
             Assert.Equal(antes, despues)
         End Using
+    End Sub
+
+    ''' <summary>
+    ''' The next dialog is handed to accion and then closed. accion runs once the dialog is up, out of
+    ''' the session's clock, so that the clock answers the message boxes it brings up.
+    ''' </summary>
+    Private Shared Sub Atender(ByVal s As Sesion, ByVal accion As Action(Of frmDepositos))
+        s.Responder(Sub(f) f.BeginInvoke(New MethodInvoker(Sub()
+                                                               Try
+                                                                   accion(f)
+                                                               Finally
+                                                                   f.Close()
+                                                               End Try
+                                                           End Sub)))
     End Sub
 
     ''' <summary>The button of that text on the dialog's bar, pressed.</summary>
