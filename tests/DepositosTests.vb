@@ -108,17 +108,16 @@ Public Class DepositosTests
     End Sub
 
     ''' <summary>
-    ''' The next dialog is handed to accion and then closed. accion runs once the dialog is up, out of
-    ''' the session's clock, so that the clock answers the message boxes it brings up.
+    ''' The next dialog is handed to accion and then closed.
     ''' </summary>
     Private Shared Sub Atender(ByVal s As Sesion, ByVal accion As Action(Of frmDepositos))
-        s.Responder(Sub(f) f.BeginInvoke(New MethodInvoker(Sub()
-                                                               Try
-                                                                   accion(f)
-                                                               Finally
-                                                                   f.Close()
-                                                               End Try
-                                                           End Sub)))
+        s.Responder(Sub(f)
+                        Try
+                            accion(f)
+                        Finally
+                            f.Close()
+                        End Try
+                    End Sub)
     End Sub
 
     ''' <summary>The button of that text on the dialog's bar, pressed.</summary>

@@ -59,7 +59,9 @@ Public Class Sesion
             ElseIf f.Modal Then
                 Atendidos.Add(f)
                 If Respuestas.Count > 0 Then
-                    Respuestas.Dequeue()(f)
+                    ' Run out of this tick, so the clock answers the message boxes that it brings up.
+                    Dim accion As Action(Of Form) = Respuestas.Dequeue()
+                    f.BeginInvoke(New MethodInvoker(Sub() accion(f)))
                 Else
                     Mensajes.Add("(sin respuesta) " & f.Text)
                     f.Close()
