@@ -170,7 +170,7 @@ Partial Public Class Creditos
             Dim lineas As List(Of DataRow) = LineasDe(p)
             Dim monto As Decimal = lineas.Sum(Function(l) Welridor.Importe(l("Debe")))
             If monto = 0 Or ConciliadoDe(lineas) <> monto Then Continue For
-            respuesta.Add(New wsCreditos.clsPolizasCapturadas With {.Cuenta = "|1|F", .Campo2 = p("Poliza"), .TipoCuenta = p("Fecha"), .Monto = monto.ToString("0.00", CultureInfo.InvariantCulture),
+            respuesta.Add(New wsCreditos.clsPolizasCapturadas With {.Cuenta = "|1|F", .Campo2 = p("Poliza"), .TipoCuenta = p("Fecha"), .Monto = Welridor.Texto(monto),
                       .Movimiento = "", .Concepto = "POLIZA DE VALES ESTACION " & p("intEstacion"), .Campo7 = p("intEstacion"), .Campo8 = ""})
             For Each l As DataRow In lineas
                 Dim cargo As Boolean = Welridor.Importe(l("Debe")) > 0

@@ -34,7 +34,7 @@ Partial Public Class Creditos
         fila("strEstacion") = strEstacion
         fila("datFecha") = datFecha.ToString("yyyy-MM-dd")
         fila("strconcepto") = strconcepto
-        fila("dblImporte") = dblImporte.ToString(Globalization.CultureInfo.InvariantCulture)
+        fila("dblImporte") = Welridor.Texto(dblImporte)
         fila("strObservacion") = strObservacion
         fila("strFoliotransferencia") = strFolioTransferencia
         fila("strCuentaOrigen") = strcuentaOrigen
@@ -49,8 +49,8 @@ Partial Public Class Creditos
 
     Private Shared Function Deposito(ByVal f As DataRow) As wsCreditos.Depositos
         Return New wsCreditos.Depositos With {.intDeposito = CInt(f("intDeposito")), .strtipoDeposito = f("strtipoDeposito"), .strEstacion = f("strEstacion"),
-            .datFecha = Date.ParseExact(f("datFecha"), "yyyy-MM-dd", Nothing), .strconcepto = f("strconcepto"),
-            .dblImporte = Decimal.Parse(f("dblImporte"), Globalization.CultureInfo.InvariantCulture), .strObservacion = f("strObservacion"),
+            .datFecha = Welridor.FechaDato(f("datFecha")), .strconcepto = f("strconcepto"),
+            .dblImporte = Welridor.Importe(f("dblImporte")), .strObservacion = f("strObservacion"),
             .strFoliotransferencia = f("strFoliotransferencia"), .strCuentaOrigen = f("strCuentaOrigen"), .strBancoOCuentaOrsan = f("strBancoOCuentaOrsan"),
             .strFechaTransferOAplicacion = f("strFechaTransferOAplicacion")}
     End Function

@@ -4,13 +4,8 @@
 ' writes its header (Nota), lines (NotaDetalle) and movement (MovimientoNota); the movement's
 ' amount comes off the invoice's balance (Factura.Saldo). The layout stamps the note (Nota.UUID),
 ' and from then on the portal's stand-in (Portal.vb) hands out its XML and PDF.
-Imports System.Globalization
 
 Partial Public Class Welridor
-
-    Private Shared Function Cifra(ByVal valor As Decimal) As String
-        Return valor.ToString("0.00", CultureInfo.InvariantCulture)
-    End Function
 
     Private Shared Function Serie(ByVal intZona As Integer) As String
         Dim fila As DataRow = Filas("SerieNota", Function(f) CInt(f("IntZona")) = intZona).FirstOrDefault
@@ -36,7 +31,7 @@ Partial Public Class Welridor
         Dim fila As DataRow = Datos.Tables(tabla).NewRow
         For Each propiedad As Reflection.PropertyInfo In valores.GetType.GetProperties
             Dim valor As Object = propiedad.GetValue(valores)
-            fila(propiedad.Name) = If(TypeOf valor Is Date, Format(valor, "yyyy-MM-dd"), If(TypeOf valor Is Decimal, Cifra(valor), CStr(valor)))
+            fila(propiedad.Name) = If(TypeOf valor Is Date, Format(valor, "yyyy-MM-dd"), If(TypeOf valor Is Decimal, Texto(valor), CStr(valor)))
         Next
         Datos.Tables(tabla).Rows.Add(fila)
     End Sub
@@ -75,7 +70,7 @@ Partial Public Class Welridor
     Public Shared Function qryEXCC2020_FacturasEnc(ByVal intzona As Integer, ByVal strLetrafolio As String, ByVal dblFactura As String, ByVal lngCliente As Integer, ByVal intArea As Integer, ByVal intDepto As Integer) As wsWelridor.clsqryEXCC2020_FacturasEnc()
         Return Filas("Factura", Function(f) f("LetraFolio") = strLetrafolio AndAlso f("Factura") = dblFactura AndAlso CInt(f("lngCliente")) = lngCliente AndAlso
                                               CInt(EmisorDe(f("intEstacion"))("IntZona")) = intzona).
-            Select(Function(f) New wsWelridor.clsqryEXCC2020_FacturasEnc With {.dblTotal = f("Total"), .dblMontoSaldado = Cifra(Importe(f("Total")) - Importe(f("Saldo"))), .datFecha = f("Fecha")}).ToArray
+            Select(Function(f) New wsWelridor.clsqryEXCC2020_FacturasEnc With {.dblTotal = f("Total"), .dblMontoSaldado = Texto(Importe(f("Total")) - Importe(f("Saldo"))), .datFecha = f("Fecha")}).ToArray
     End Function
 
     Public Shared Function qryEXCC2020_ValidacionRegistro(ByVal intzona As Integer, ByVal strLetraFolio As String, ByVal dblNota As String, ByVal intEstacion As String) As wsWelridor.clsqryEXCC2020_ValidacionRegistro()
@@ -124,8 +119,8 @@ Partial Public Class Welridor
         Dim mov As DataRow = Movimiento(nota)
         Dim fac As DataRow = FacturaDe(intEstacion, nota("strLetraFactura"), nota("dblFactura"))
         If mov Is Nothing OrElse fac Is Nothing Then Return RegistroNota(False)
-        mov("MS") = Cifra(CDec(MS))
-        fac("Saldo") = Cifra(Importe(fac("Saldo")) - CDec(MS))
+        mov("MS") = Texto(CDec(MS))
+        fac("Saldo") = Texto(Importe(fac("Saldo")) - CDec(MS))
         Return RegistroNota(True)
     End Function
 

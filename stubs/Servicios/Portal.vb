@@ -40,7 +40,7 @@ Module Portal
                    <Receptor nombre=<%= Cliente(nota)("NombreCliente") %>/>
                    <Conceptos>
                        <%= From l In Welridor.Detalle(nota) Select <Concepto cantidad=<%= l("dblCantidad") %> noIdentificacion=<%= l("intProducto") %> descripcion=<%= nota("strConcepto") %>
-                                                                       valorUnitario=<%= l("dblPrecio") %> importe=<%= (Welridor.Importe(l("dblCantidad")) * Welridor.Importe(l("dblPrecio"))).ToString("0.00", Globalization.CultureInfo.InvariantCulture) %>/> %>
+                                                                       valorUnitario=<%= l("dblPrecio") %> importe=<%= Welridor.Texto(Welridor.Importe(l("dblCantidad")) * Welridor.Importe(l("dblPrecio"))) %>/> %>
                    </Conceptos>
                    <Impuestos totalImpuestosTrasladados=<%= nota("dblIVANota") %>/>
                    <Complemento>

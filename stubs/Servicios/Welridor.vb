@@ -45,7 +45,7 @@ Partial Public Class Welridor
                                                 FechaDato(f("Fecha")) >= fecha_inicial.Date AndAlso FechaDato(f("Fecha")) <= fecha_final.Date).OrderBy(Function(f) FechaDato(f("Fecha")))
     End Function
 
-    Private Shared Function Texto(ByVal importe As Decimal) As String
+    Friend Shared Function Texto(ByVal importe As Decimal) As String
         Return importe.ToString("0.00", Globalization.CultureInfo.InvariantCulture)
     End Function
 
