@@ -130,7 +130,7 @@ Public Class UDia
 
     Private Sub Label4_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Label4.LinkClicked
 
-        RaiseEvent Pendientes_Click(lbldia)
+        RaiseEvent Pendientes_Click(Label4)
     End Sub
 
     Private Sub Label5_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Label5.LinkClicked

@@ -41,6 +41,6 @@ Public Class UDiaTests
         Pulsar(dia.Label4, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Nothing))
         Pulsar(dia.Label5, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Nothing))
         Pulsar(dia.Label6, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Nothing))
-        Assert.Equal({"Seleccionado UDia", "Pendientes lbldia", "Terminados Label5", "Cancelados Label6"}, eventos)
+        Assert.Equal({"Seleccionado UDia", "Pendientes Label4", "Terminados Label5", "Cancelados Label6"}, eventos)
     End Sub
 End Class
