@@ -120,9 +120,8 @@ Public Class Usr_EXCC2130
     Public Function Validacion_Fechas() As Boolean
         ' DateDiff by month counts month boundaries crossed, not elapsed time. From the 1st of a
         ' month to the last day of the next month gives 1 and passes; from the last day of a month
-        ' to the 1st two months later gives 2 and fails. An end date before the start gives a
-        ' negative count and also passes.
-        If DateDiff(DateInterval.Month, DateTimePicker1.Value, DateTimePicker2.Value) <= 1 Then
+        ' to the 1st two months later gives 2 and fails. An end date before the start fails.
+        If DateTimePicker2.Value.Date >= DateTimePicker1.Value.Date AndAlso DateDiff(DateInterval.Month, DateTimePicker1.Value, DateTimePicker2.Value) <= 1 Then
             Validacion_Fechas = True
         Else
             Validacion_Fechas = False
@@ -200,9 +199,13 @@ Public Class Usr_EXCC2130
                 fechaCambio = CDate(fila.Cells("datFecha").Value)
             Next
 
+            fechaCambio = CDate("01/01/1900")
             For Each fila As DataGridViewRow In DataGridView1.Rows
-                fechaCambio = CDate(fila.Cells("datFecha").Value)
-                n_fila = 1
+                If fechaCambio <> CDate(fila.Cells("datFecha").Value) Then
+                    n_fila = 1
+                    fechaCambio = CDate(fila.Cells("datFecha").Value)
+                    radical = fechaCambio.Month.ToString.PadLeft(2, "0") & tipo_de_poliza & fechaCambio.Day
+                End If
 
                 ' Each grid row becomes one detail line. When Debe is zero it is sent as type 1
                 ' with the Haber amount; otherwise it is sent as type 0 with the Debe amount.
@@ -249,9 +252,9 @@ Public Class Usr_EXCC2130
                                                       CType(Me.ParentForm, frmPrincipal).Usuario)
 
             Dim fechaCambio As Date
+            n_fila = 1
             For Each fila As DataGridViewRow In DataGridView1.Rows
                 fechaCambio = CDate(fila.Cells("datFecha").Value)
-                n_fila = 1
 
                 respuesta = ws.qryEXVT2130_App_PolizasDetalle(empresa.IntZona, _
                                                               empresa.NoEmpresa, _
@@ -372,6 +375,7 @@ Public Class Usr_EXCC2130
             System.Diagnostics.Process.Start("notepad.exe", ruta)
 
         Catch ex As Exception
+            sw.Close()
             MessageBox.Show("Escritura realizada incorrectamente")
         End Try
 
