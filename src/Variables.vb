@@ -540,9 +540,12 @@ Module Variables
         email.IsBodyHtml = True
         email.Attachments.Add(Adjunto)
 
-        smtp_account.Send(email)
-        ' Disposing the message also disposes its attachments, releasing the PDF file.
-        email.Dispose()
+        Try
+            smtp_account.Send(email)
+        Finally
+            ' Disposing the message also disposes its attachments, releasing the PDF file.
+            email.Dispose()
+        End Try
         smtp_account = Nothing
     End Sub
 
@@ -550,7 +553,7 @@ Module Variables
         ' In Visual Basic, Nothing = String.Empty is True, so a Nothing address also returns False
         ' before Regex.Match sees it.
         If email = String.Empty Then Return False
-        Dim rgx As New System.Text.RegularExpressions.Regex("^[\w._%-]+@[\w.-]+\.[a-zA-Z]{2,4}$")
+        Dim rgx As New System.Text.RegularExpressions.Regex("^[\w._%-]+@[\w.-]+\.[a-zA-Z]{2,}$")
         Dim match As System.Text.RegularExpressions.Match = rgx.Match(email)
         Return match.Captures.Count <> 0
     End Function
@@ -561,7 +564,7 @@ Module Variables
     Public Function ConstruirDatatable(ByVal RutaCompletaArchivo As String, ByVal Separador As Char) As DataTable
 
         Dim dt As New DataTable("MyTable")
-        Dim Lector As System.IO.StreamReader
+        Dim Lector As System.IO.StreamReader = Nothing
         Dim Strlineas As String
         Dim Array_Columnas() As String
         Dim I As Integer
@@ -594,6 +597,7 @@ Module Variables
             Dim Mensage As String = "alert ('Ha ocurrido el siguiente error al importar el archivo: " & ex.ToString() & "');"
             Return New DataTable("Empty")
         Finally
+            If Lector IsNot Nothing Then Lector.Close()
         End Try
 
         Return dt
