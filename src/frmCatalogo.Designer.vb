@@ -76,7 +76,7 @@ Partial Class frmCatalogo
         Me.TableLayoutPanel1.Controls.Add(Me.Label1, 0, 0)
         Me.TableLayoutPanel1.Controls.Add(Me.txtDescripcion, 1, 0)
         Me.TableLayoutPanel1.Controls.Add(Me.lblRegistros, 2, 2)
-        Me.TableLayoutPanel1.Controls.Add(Me.dgResultados, 2, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.dgResultados, 0, 1)
         Me.TableLayoutPanel1.Controls.Add(Me.Label3, 1, 2)
         Me.TableLayoutPanel1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TableLayoutPanel1.Location = New System.Drawing.Point(3, 62)
