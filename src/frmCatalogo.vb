@@ -26,6 +26,7 @@ Public Class frmCatalogo
         ' KeyPreview is on, so Enter and Escape reach the form even while the text box has focus.
         If e.KeyCode = Windows.Forms.Keys.Enter Then
             llena_grid(txtDescripcion.Text)
+            lblRegistros.Text = "Registros:  " & FormatNumber(dgResultados.RowCount, 2)
         End If
     End Sub
     Private Sub frmCatalogo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -160,11 +161,13 @@ Public Class frmCatalogo
     Public Function Extraer_Nota() As Boolean
         Try
             ' The XML download serves as the availability check. The PDF is fetched only when it
-            ' succeeds, and its own result is not checked before Explorer opens the path.
+            ' succeeds, and its own result is checked before Explorer opens the path.
             If obtener_archivos_konesh("xml") = False Then
                 Return False
             Else
-                obtener_archivos_konesh("pdf")
+                If obtener_archivos_konesh("pdf") = False Then
+                    Return False
+                End If
                 ' This path must match the one written in obtener_archivos_konesh: the Temporales
                 ' folder, then serie, folio, ".pdf". The quotes keep it one argument if the parts
                 ' contain spaces.
@@ -220,8 +223,10 @@ Public Class frmCatalogo
         Me.Enabled = False
         fila = dgResultados.CurrentCell.RowIndex
 
-        ' This needs a CTE column in the bound data, and that column is read in every mode.
-        Mostrar_Reporte(dgResultados.Rows(fila).Cells("CTE").Value.ToString)
+        ' This needs a CTE column in the bound data, so modes without it show no report.
+        If dgResultados.Columns.Contains("CTE") Then
+            Mostrar_Reporte(dgResultados.Rows(fila).Cells("CTE").Value.ToString)
+        End If
         Me.Enabled = True
     End Sub
 
@@ -283,29 +288,31 @@ Public Class frmCatalogo
                     Dim impresora As String
                     impresora = Settings.PrinterName
                     Dim miPapel As New RG.Reports.Papel(27.94, 21.59, 0.762, 0.762, 0.977, 0.977)
+                    Dim rutaPdf As String = "C:\GalnodorSystem\Temporales\" & NombreArchivoValido(dgr.Cells("CTE").Value & "-" & dgr.Cells("NOMBRE").Value) & ".pdf"
 
                     frmReporte = New RG.Reports.frmViewer
                     With frmReporte
                         .PathReporte = "C:\GalnodorSystem\Reportes\rptqryEXCC4040_Sel_Rep_Antiguedad_CtesDet.rdlc"
                         ' The attachment path passed to Envio_Correo must equal Ruta_PDF, since
                         ' the viewer writes the PDF there when Iniciar runs.
-                        .Ruta_PDF = "C:\GalnodorSystem\Temporales\" & dgr.Cells("CTE").Value & "-" & dgr.Cells("NOMBRE").Value & ".pdf"
+                        .Ruta_PDF = rutaPdf
                         .Tipo_Consulta = RG.Reports.frmViewer.TipoConsulta.PDF
 
                         .Datos = Generar_Reporte_qryEXCC4040_Sel_Rep_Antiguedad_CtesDet(dgResultados, zona, 0, 0, 0, CInt(dgr.Cells("CTE").Value), 0, 0, 0, 0, EXCC4360_Fecha_Corte, EXCC4360_TipoOrden, EXCC4360_DiasX_Periodo, EXCC4360_Incluir, CDate(EXCC4360_Fecha_Corte), "Dias Periodo:" & EXCC4360_DiasX_Periodo, "Incluir: Saldo", Now.ToString)
 
-                        ' Exit Sub leaves the whole loop. The remaining rows are not sent and the
-                        ' summary message is not shown.
+                        ' An empty report skips only this row. The remaining rows are still sent
+                        ' and the summary message is shown.
                         If Reporte_Vacio Then
                             MsgBox("No hay resultados")
-                            Exit Sub
+                        Else
+                            .Iniciar(Nothing)
+                            Envio_Correo(rutaPdf, dgr.Cells("EM@IL-1").Value, dgr.Cells("EM@IL-2").Value, Destinatario_Aviso, zona, tipo, dgr.Cells("EM@IL-SUP").Value)
+                            ' Incremented after each Envio_Correo call; this is the total reported at
+                            ' the end.
+                            con_error = con_error + 1
                         End If
-                        .Iniciar(Nothing)
-                        Envio_Correo("C:\GalnodorSystem\Temporales\" & dgr.Cells("CTE").Value & "-" & dgr.Cells("NOMBRE").Value & ".pdf", dgr.Cells("EM@IL-1").Value, dgr.Cells("EM@IL-2").Value, Destinatario_Aviso, zona, tipo, dgr.Cells("EM@IL-SUP").Value)
-                        ' Incremented after each Envio_Correo call; this is the total reported at
-                        ' the end.
-                        con_error = con_error + 1
                     End With
+                    frmReporte.Dispose()
                     ' Reset is needed because the variable lives outside the loop. Without it, the
                     ' next row with no flag would resend to this recipient.
                     Destinatario_Aviso = ""
@@ -331,7 +338,15 @@ Public Class frmCatalogo
             .Iniciar(Nothing)
         End With
         frmReporteVisualizador.ShowDialog()
+        frmReporte.Dispose()
+        frmReporteVisualizador.Dispose()
     End Sub
+    Private Function NombreArchivoValido(ByVal nombre As String) As String
+        For Each c As Char In System.IO.Path.GetInvalidFileNameChars()
+            nombre = nombre.Replace(c, "_"c)
+        Next
+        Return nombre
+    End Function
     Private Sub Mostrar_Reporte_zona()
         frmReporte = New RG.Reports.frmViewer
         frmReporteVisualizador = New frmReporteMain
