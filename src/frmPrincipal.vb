@@ -365,6 +365,7 @@ Public Class frmPrincipal
                 AgregarBoton("Imprimir", Nothing, Nothing)
                 AgregarBoton("Procesar", Nothing, Nothing)
                 AgregarBoton("Guardar", Nothing, Nothing)
+                AgregarBoton("Archivo", Nothing, Nothing)
             Case 1 'EXCC2020 - Nota - Credito
                 QuitarBotones()
                 AgregarBoton("Nuevo", Nothing, Nothing)

@@ -12,7 +12,7 @@ Public Class InicioTests
         Using s As New Sesion("usuarioa")
             Assert.Equal("Welridor", s.Principal.Text)
             Assert.Equal("Poliza-Cobranza, Notas-Credito, Poliza-Piso, Antigüedad Saldos, Conciliaciones, C-Vales (no), C-Cobranza (no), C-Piso (no)", Estado(s))
-            Assert.Equal({"Imprimir", "Procesar", "Guardar"}, Sesion.Controles(s.Principal.Controls.Find("BarraMenu", True)(0)).OfType(Of Button).Where(Function(b) b.Visible AndAlso b.Text <> "X").Select(Function(b) b.Text))
+            Assert.Equal({"Imprimir", "Procesar", "Guardar", "Archivo"}, Sesion.Controles(s.Principal.Controls.Find("BarraMenu", True)(0)).OfType(Of Button).Where(Function(b) b.Visible AndAlso b.Text <> "X").Select(Function(b) b.Text))
             Assert.True(s.Pantalla(Of Usr_EXCC2130).Visible)
             Assert.Empty(s.Mensajes)
         End Using

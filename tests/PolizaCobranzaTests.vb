@@ -72,6 +72,9 @@ Public Class PolizaCobranzaTests
             Assert.Equal({"|1|PC,11 PC10,'10/11/2026',1,1,'N','CARTERA DEL DIA 20261110','N'",
                           "|1.1|'110.1.2.1','','0',800.00,'DEP-1110','DEPOSITO COBRANZA DEL DIA',''",
                           "|1.1|'105.1.3.1','','1',800.00,'B-602','COBRO CONSTRUCTORA LA LOMA',''"}, IO.File.ReadAllLines(Archivo))
+            IO.File.Delete(Archivo)
+            s.Boton("Archivo")
+            Assert.Equal(3, IO.File.ReadAllLines(Archivo).Length)
         End Using
     End Sub
 
