@@ -250,7 +250,7 @@ Public Class usrConciliacionVales
 
                 row.DefaultCellStyle.BackColor = Color.LightYellow
                 row.Cells("LIGAR").ReadOnly = True
-            Else
+            ElseIf row.Cells("CUENTA").Value <> "TOTALES" Then
                 row.DefaultCellStyle.BackColor = Color.White
                 row.Cells("LIGAR").ReadOnly = False
             End If
@@ -286,7 +286,7 @@ Public Class usrConciliacionVales
                 Dim celda As New DataGridViewTextBoxCell
                 row.Cells("LIGAR") = celda
                 row.Cells("LIGAR").ReadOnly = True
-            Else
+            ElseIf row.Cells("CUENTA").Value <> "TOTALES" Then
                 row.DefaultCellStyle.BackColor = Color.White
                 row.Cells("LIGAR").ReadOnly = False
             End If
@@ -326,7 +326,7 @@ Public Class usrConciliacionVales
     End Sub
 
     Private Sub dgResultados_Click(sender As Object, e As System.EventArgs) Handles dgResultados.Click
-        valida_registro()
+        If dgResultados.CurrentCell IsNot Nothing Then fila = dgResultados.CurrentCell.RowIndex
     End Sub
     Private Sub dgResultados_CellContentClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgResultados.CellContentClick
         ' Only data rows in the LIGAR column, index 0, are handled.
@@ -358,10 +358,14 @@ Public Class usrConciliacionVales
         Dim intIdLigado As Integer = 0
         ' The totals are recomputed here so the check uses the ticks as they are now.
         recorrer_grid()
-        ' Debits must equal credits before anything is saved. With nothing ticked both sums are 0,
-        ' so the check passes and a header is still requested.
+        ' Debits must equal credits before anything is saved. With nothing ticked both sums are 0
+        ' and nothing is saved.
         If suma_debe <> suma_haber Then
             MsgBox("Existe diferencia entre el debe y haber")
+            Return
+        End If
+        If suma_debe = 0 And suma_haber = 0 Then
+            MsgBox("No hay registros seleccionados!")
             Return
         End If
         ' The header is saved first; its returned id ties every detail row to this reconciliation.

@@ -18,10 +18,11 @@ Public Class ConciliacionValesTests
         Return v.dgResultados.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(nombre).Value)).ToArray
     End Function
 
-    ''' <summary>The row picked and the grid clicked, as the user ticks or unticks it.</summary>
+    ''' <summary>A cell of the row double-clicked (its click, then the double click), as the user ticks it.</summary>
     Private Shared Sub Marcar(ByVal v As usrConciliacionVales, ByVal fila As Integer)
         v.dgResultados.CurrentCell = v.dgResultados.Rows(fila).Cells("FECHA")
         v.dgResultados.GetType.GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(v.dgResultados, {EventArgs.Empty})
+        v.dgResultados.GetType.GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(v.dgResultados, {New DataGridViewCellEventArgs(v.dgResultados.CurrentCell.ColumnIndex, fila)})
     End Sub
 
     Private Shared Sub Enter(ByVal caja As TextBox, ByVal texto As String)
@@ -35,9 +36,10 @@ Public Class ConciliacionValesTests
             Dim v As usrConciliacionVales = Abrir(s, #11/21/2026#)
             Assert.Equal({"1130001000102", "4010001000102", "2160001000102", "0125091377", "TOTALES"}, Columna(v, "CUENTA"))
             Assert.Equal({"VALES 21/11", "VALES 21/11", "VALES 21/11", "102 VALES 21NOV", ""}, Columna(v, "REFERENCIA"))
+            s.Boton("Conciliar")
             Marcar(v, 0)
             s.Boton("Conciliar")
-            Assert.Equal({"Existe diferencia entre el debe y haber"}, s.Mensajes)
+            Assert.Equal({"No hay registros seleccionados!", "Existe diferencia entre el debe y haber"}, s.Mensajes)
             Assert.Equal({"0", "0", "0", "0", "0"}, Columna(v, "intEstatus"))
 
             Marcar(v, 3)
