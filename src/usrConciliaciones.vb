@@ -6,6 +6,7 @@ Public Class usrConciliaciones
     Dim dtArchivo As New DataTable
     Dim ruta As String = "C:\GalnodorSystem\Temporales\PolizaConciliacionVales.txt"
     Dim existe_conciliado As Integer = 0
+    Dim archivo_escrito As Boolean = False
 
     Public Sub inicio()
         Noes = cboEstaciones.SelectedValue
@@ -69,7 +70,11 @@ Public Class usrConciliaciones
             MsgBox("Por Performance no se puede procesar mas de 10 dias!")
             Exit Sub
         End If
-        busca_polizas(dgResultados, Noes, TipoPol, "Llenar grid")
+        If cboEstaciones.Enabled = True Then
+            busca_polizas(dgResultados, Noes, TipoPol, "Llenar grid")
+        Else
+            busca_polizas(dgResultados, "", TipoPol, "Llenar grid")
+        End If
         recorrer_grid()
     End Sub
 
@@ -113,9 +118,15 @@ Public Class usrConciliaciones
             If My.Computer.FileSystem.FileExists(ruta) Then
                 My.Computer.FileSystem.DeleteFile(ruta)
             End If
+            archivo_escrito = False
             escribe(dtArchivo)
-            Label3.Text = "Archivo Procesado!"
-            Label3.BackColor = Color.DarkSeaGreen
+            If archivo_escrito Then
+                Label3.Text = "Archivo Procesado!"
+                Label3.BackColor = Color.DarkSeaGreen
+            Else
+                Label3.Text = "RESUMEN DE CONCILIACIONES"
+                Label3.BackColor = Color.Silver
+            End If
         Else
             For Each row As wsCreditos.clsPolizasCapturadas In Reportes
                 Dim fila As DataRow = dtNotas.NewRow
@@ -162,6 +173,7 @@ Public Class usrConciliaciones
 
     End Sub
     Public Sub escribe(ByVal tabla As DataTable)
+        Dim Objeto As System.IO.StreamWriter = Nothing
 
         Try
 
@@ -187,7 +199,6 @@ Public Class usrConciliaciones
 
             llave = False
 
-            Dim Objeto As System.IO.StreamWriter
             Objeto = System.IO.File.AppendText(ruta)
 
             For Each rowR As DataRow In tabla.Rows
@@ -203,11 +214,13 @@ Public Class usrConciliaciones
             ' The writer is flushed and closed before Notepad opens the file.
             Objeto.Flush()
             Objeto.Close()
+            archivo_escrito = True
             MessageBox.Show("Escritura realizada con éxito")
 
             Process.Start("notepad.exe", ruta)
 
         Catch ex As Exception
+            If Objeto IsNot Nothing Then Objeto.Close()
             MessageBox.Show("Escritura realizada incorrectamente")
         End Try
     End Sub

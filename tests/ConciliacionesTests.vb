@@ -50,6 +50,7 @@ Public Class ConciliacionesTests
             Dim c As usrConciliaciones = Resumen(s, #11/23/2026#, #11/23/2026#)
             Pulsar(c.Label1)
             Assert.False(c.cboEstaciones.Enabled)
+            c.btnBuscar.PerformClick()
             Assert.Equal({"102", "201", ""}, Columna(c, "ESTACION"))
             Assert.Equal(FormatNumber(2750, 2), Columna(c, "MONTOPOLIZA")(2))
             Pulsar(c.Label1)
