@@ -96,10 +96,15 @@ Public Class usrEXCC4360
     Public Sub inicio()
         Dim _Files As String
         ' Every file in the temp folder is deleted permanently before the fields reset; only error
-        ' dialogs appear.
-        For Each _Files In My.Computer.FileSystem.GetFiles("C:\GalnodorSystem\Temporales")
-            My.Computer.FileSystem.DeleteFile((_Files), Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
-        Next
+        ' dialogs appear. A missing folder or a file that cannot be deleted is skipped.
+        If My.Computer.FileSystem.DirectoryExists("C:\GalnodorSystem\Temporales") Then
+            For Each _Files In My.Computer.FileSystem.GetFiles("C:\GalnodorSystem\Temporales")
+                Try
+                    My.Computer.FileSystem.DeleteFile((_Files), Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+                Catch ex As Exception
+                End Try
+            Next
+        End If
         limpiar()
     End Sub
     Private Sub Form1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown, txtIDDelCliente.KeyDown
@@ -228,7 +233,7 @@ Public Class usrEXCC4360
             NombreCliente = 0
             txtIDDelCliente.Text = "0"
             txtNombreCliente.Text = "T O D O S"
-            txtIDAlCliente.Text = "0"
+            txtIDAlCliente.Text = "999999"
             txtNombreAlCliente.Text = "T O D O S"
         Else
             Exit Sub
