@@ -164,8 +164,8 @@ Public Class usrEXVT2135
     Public Function Validacion_Fechas() As Boolean
         ' DateDiff counts calendar-month boundaries, not elapsed days. The 1st of one month to the
         ' last day of the next gives 1 and passes. The 31st of one month to the 1st of the month
-        ' after next gives 2 and fails. An end date before the start date also passes.
-        If DateDiff(DateInterval.Month, Me.DateTimePicker1.Value, Me.DateTimePicker2.Value) <= 1 Then
+        ' after next gives 2 and fails. An end date before the start date fails.
+        If Me.DateTimePicker2.Value.Date >= Me.DateTimePicker1.Value.Date AndAlso DateDiff(DateInterval.Month, Me.DateTimePicker1.Value, Me.DateTimePicker2.Value) <= 1 Then
             Return True
         Else
             Return False
@@ -174,6 +174,7 @@ Public Class usrEXVT2135
 
     Public Sub escribe(ByVal tabla As DataTable, ByVal strtipoPol As String)
         Dim strPoliza As String = ""
+        Dim objStrWrite As StreamWriter = Nothing
 
         Try
 
@@ -199,7 +200,7 @@ Public Class usrEXVT2135
 
             ' AppendText creates the file if it is missing and appends if it exists. The
             ' fresh-file result depends on the delete in Archivo.
-            Dim objStrWrite As StreamWriter = File.AppendText(Me.ruta)
+            objStrWrite = File.AppendText(Me.ruta)
 
 
             If strtipoPol = " PI" Then strPoliza = "VENTA PISO DEL "
@@ -280,6 +281,7 @@ Public Class usrEXVT2135
             Process.Start("notepad.exe", ruta)
 
         Catch ex As Exception
+            If objStrWrite IsNot Nothing Then objStrWrite.Close()
             MessageBox.Show("Escritura realizada incorrectamente")
         End Try
 
