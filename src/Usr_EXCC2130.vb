@@ -185,7 +185,7 @@ Public Class Usr_EXCC2130
                                                               empresa.NoEmpresa, _
                                                               empresa.IntEstacion, _
                                                               CDate(fila.Cells("datFecha").Value).Year, _
-                                                              CInt(fecha.Month.ToString.PadLeft(2, "0")), _
+                                                              fecha.Month, _
                                                               tipo_de_poliza, _
                                                               fecha_fin.Month.ToString.PadLeft(2, "0"), _
                                                               radical, _
@@ -213,7 +213,7 @@ Public Class Usr_EXCC2130
                                                               empresa.NoEmpresa, _
                                                               empresa.IntEstacion, _
                                                               CDate(fila.Cells("datFecha").Value).Year, _
-                                                              CInt(CDate(fila.Cells("datFecha").Value).Month.ToString.PadLeft(2, "0")), _
+                                                              CDate(fila.Cells("datFecha").Value).Month, _
                                                               n_fila, _
                                                               tipo_de_poliza, _
                                                               CDate(fila.Cells("datFecha").Value).Day, _
@@ -240,8 +240,8 @@ Public Class Usr_EXCC2130
             respuesta = ws.qryEXVT2130_App_PolizasEnc(empresa.IntZona, _
                                                       empresa.NoEmpresa, _
                                                       empresa.IntEstacion, _
-                                                      CInt(Format(DateTimePicker1.Value, "yyyy")), _
-                                                      CInt(DateTimePicker1.Value.Month.ToString.PadLeft(2, "0")), _
+                                                      DateTimePicker1.Value.Year, _
+                                                      DateTimePicker1.Value.Month, _
                                                       tipo_de_poliza, _
                                                       Format(DateTimePicker1.Value.Day), _
                                                       radical, _
@@ -260,7 +260,7 @@ Public Class Usr_EXCC2130
                                                               empresa.NoEmpresa, _
                                                               empresa.IntEstacion, _
                                                               CDate(fila.Cells("datFecha").Value).Year, _
-                                                              CInt(CDate(fila.Cells("datFecha").Value).Month.ToString.PadLeft(2, "0")), _
+                                                              CDate(fila.Cells("datFecha").Value).Month, _
                                                               n_fila, _
                                                               tipo_de_poliza, _
                                                               CDate(fila.Cells("datFecha").Value).Day, _
