@@ -259,7 +259,7 @@ Public Class frmCatalogo
     Private Sub BarraMenu_ClickBoton(ByVal Nombre As String) Handles BarraMenu.ClickBoton
         Dim Destinatario_Aviso As String = ""
         Dim tipo As String = ""
-        Dim con_error As Integer = 0
+        Dim envios As Integer = 0
         If Nombre = "Enviar" Then
             ' Conflicting rows are cleared first, so each row reaching the checks below has at
             ' most one flag set.
@@ -309,7 +309,7 @@ Public Class frmCatalogo
                             Envio_Correo(rutaPdf, dgr.Cells("EM@IL-1").Value, dgr.Cells("EM@IL-2").Value, Destinatario_Aviso, zona, tipo, dgr.Cells("EM@IL-SUP").Value)
                             ' Incremented after each Envio_Correo call; this is the total reported at
                             ' the end.
-                            con_error = con_error + 1
+                            envios = envios + 1
                         End If
                     End With
                     frmReporte.Dispose()
@@ -318,7 +318,7 @@ Public Class frmCatalogo
                     Destinatario_Aviso = ""
                 End If
             Next
-            MsgBox("Se realizaron " & con_error & " envios de estados de cuenta!")
+            MsgBox("Se realizaron " & envios & " envios de estados de cuenta!")
         End If
         If Nombre = "Imprimir" Then
             Mostrar_Reporte_zona()
