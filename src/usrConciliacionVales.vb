@@ -87,10 +87,10 @@ Public Class usrConciliacionVales
         dg.ReadOnly = False
         ' LIGAR is added before the DataSource is bound, so it is column 0;
         ' dgResultados_CellContentClick relies on that index.
-        Dim HPlay_Column As New DataGridViewCheckBoxColumn()
-        HPlay_Column.Name = "LIGAR"
-        HPlay_Column.ReadOnly = False
-        dg.Columns.Add(HPlay_Column)
+        Dim Ligar_Column As New DataGridViewCheckBoxColumn()
+        Ligar_Column.Name = "LIGAR"
+        Ligar_Column.ReadOnly = False
+        dg.Columns.Add(Ligar_Column)
         dg.DataSource = Variables.dtNotas
 
 
