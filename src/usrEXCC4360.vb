@@ -107,7 +107,7 @@ Public Class usrEXCC4360
         End If
         limpiar()
     End Sub
-    Private Sub Form1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown, txtIDDelCliente.KeyDown
+    Private Sub usrEXCC4360_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown, txtIDDelCliente.KeyDown
         If e.KeyCode = Keys.Enter Then
             ' Enter moves to the next control like Tab, both on the panel and in the client id
             ' box.
