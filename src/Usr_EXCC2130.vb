@@ -1,9 +1,9 @@
 Imports System.IO
 Public Class Usr_EXCC2130
 
-    Dim dt2130 As New DataTable, dt2135 As New DataTable, dtArchivo As New DataTable
+    Dim dt2130 As New DataTable, dtArchivo As New DataTable
     Dim ruta As String = "C:\GalnodorSystem\Temporales\PolizaCobranza.txt"
-    Dim tipo_reporte As String = "", NombreReporte As String = ""
+    Dim tipo_reporte As String = ""
 
     ''' <summary>
     ''' Holds the table from the latest consultar; each query replaces it.
@@ -291,7 +291,6 @@ Public Class Usr_EXCC2130
     End Sub
 
     Public Sub escribe(ByVal tabla As DataTable, ByVal strtipoPol As String)
-        Dim comprobante As String = ""
         ' With no rows the file is not recreated, and Archivo has already deleted the previous
         ' one.
         If dtArchivo.Rows.Count <= 0 Then
@@ -301,7 +300,7 @@ Public Class Usr_EXCC2130
 
         Dim cabecero As DataRow = tabla.Rows(0)
 
-        Dim NuEncabezado As String = "", sigueCaptura As Boolean = False, Car As Integer = 0, cta As String = "", caracter As String = "", strDepto As String = "", cmbRenglones As String = "", strReporte As String = "", sql As String = "", strInsert As String = ""
+        Dim NuEncabezado As String = "", sigueCaptura As Boolean = False, Car As Integer = 0, cta As String = "", caracter As String = "", strDepto As String = "", cmbRenglones As String = ""
 
         ' AppendText creates the file if it is absent. It sits outside the Try, so a failure
         ' opening the file reaches the caller.

@@ -569,7 +569,6 @@ Module Variables
         Dim Array_Columnas() As String
         Dim I As Integer
         Dim Fila As DataRow
-        Dim Mandar_Mensaje As Boolean = False
         Try
             'Abrimos el archivo que esta en la ruta completa.
             Lector = System.IO.File.OpenText(RutaCompletaArchivo)
@@ -594,7 +593,6 @@ Module Variables
             Loop
             Lector.Close()
         Catch ex As Exception
-            Dim Mensage As String = "alert ('Ha ocurrido el siguiente error al importar el archivo: " & ex.ToString() & "');"
             Return New DataTable("Empty")
         Finally
             If Lector IsNot Nothing Then Lector.Close()

@@ -1,7 +1,5 @@
 Public Class usrConciliaciones
 
-    Dim num_dias As Integer
-    Dim Nombre_Tipo_Poliza As String = ""
     Dim TipoPol As String = " PV"
     Dim dtArchivo As New DataTable
     Dim ruta As String = "C:\GalnodorSystem\Temporales\PolizaConciliacionVales.txt"
@@ -182,22 +180,6 @@ Public Class usrConciliaciones
                 MsgBox("No se encontraron resultados!")
                 Exit Sub
             End If
-            Dim Titulo As String
-            Dim fila As DataRow
-            Dim llavante = ""
-            Dim llave As Boolean = False
-            Dim num_polizas As Integer = 0
-            Dim cuenta = ""
-            Dim cuenta_completa = ""
-            Dim cuenta_final = ""
-            Dim Campo2 As String = ""
-            Dim TIpoCuenta = ""
-            Dim monto = ""
-
-            fila = tabla.Rows.Item(0)
-            Titulo = ""
-
-            llave = False
 
             Objeto = System.IO.File.AppendText(ruta)
 

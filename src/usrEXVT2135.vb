@@ -193,10 +193,7 @@ Public Class usrEXVT2135
             Dim aux As String = ""
             Dim aux_depa As String = ""
             Dim aux2_depa As String = ""
-            Dim aux3_depa As String = ""
             Dim cuenta_concatena As String = ""
-            Dim referencia As String = ""
-            Dim concepto As String = ""
 
             ' AppendText creates the file if it is missing and appends if it exists. The
             ' fresh-file result depends on the delete in Archivo.
