@@ -325,9 +325,6 @@ Public Class usrConciliacionVales
         valida_registro()
     End Sub
 
-    Private Sub dgResultados_Click(sender As Object, e As System.EventArgs) Handles dgResultados.Click
-        If dgResultados.CurrentCell IsNot Nothing Then fila = dgResultados.CurrentCell.RowIndex
-    End Sub
     Private Sub dgResultados_CellContentClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgResultados.CellContentClick
         ' Only data rows in the LIGAR column, index 0, are handled.
         If e.RowIndex < 0 Or e.ColumnIndex <> 0 Then Exit Sub
