@@ -340,7 +340,7 @@ Public Class usrConciliacionVales
             End If
         End If
 
-        valida_registro()
+        recorrer_grid()
     End Sub
 
     Private Sub dtFechaInicial_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtFechaInicial.ValueChanged

@@ -25,6 +25,12 @@ Public Class ConciliacionValesTests
         v.dgResultados.GetType.GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(v.dgResultados, {New DataGridViewCellEventArgs(v.dgResultados.CurrentCell.ColumnIndex, fila)})
     End Sub
 
+    ''' <summary>A click on the LIGAR box of the row.</summary>
+    Private Shared Sub Pulsar(ByVal v As usrConciliacionVales, ByVal fila As Integer)
+        v.dgResultados.CurrentCell = v.dgResultados.Rows(fila).Cells("LIGAR")
+        v.dgResultados.GetType.GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(v.dgResultados, {New DataGridViewCellEventArgs(0, fila)})
+    End Sub
+
     Private Shared Sub Enter(ByVal caja As TextBox, ByVal texto As String)
         caja.Text = texto
         caja.GetType.GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(caja, {New KeyEventArgs(Keys.Enter)})
@@ -36,6 +42,10 @@ Public Class ConciliacionValesTests
             Dim v As usrConciliacionVales = Abrir(s, #11/21/2026#)
             Assert.Equal({"1130001000102", "4010001000102", "2160001000102", "0125091377", "TOTALES"}, Columna(v, "CUENTA"))
             Assert.Equal({"VALES 21/11", "VALES 21/11", "VALES 21/11", "102 VALES 21NOV", ""}, Columna(v, "REFERENCIA"))
+            Pulsar(v, 3)
+            Assert.True(v.dgResultados.Rows(3).Cells("LIGAR").Value)
+            Pulsar(v, 3)
+            Assert.False(v.dgResultados.Rows(3).Cells("LIGAR").Value)
             s.Boton("Conciliar")
             Marcar(v, 0)
             s.Boton("Conciliar")
