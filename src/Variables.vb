@@ -593,7 +593,7 @@ Module Variables
             Loop
             Lector.Close()
         Catch ex As Exception
-            Return New DataTable("Empty")
+            Throw New Exception("Ha ocurrido el siguiente error al importar el archivo: " & ex.Message)
         Finally
             If Lector IsNot Nothing Then Lector.Close()
         End Try

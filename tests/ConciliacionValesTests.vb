@@ -103,6 +103,8 @@ Public Class ConciliacionValesTests
                                         "0125091377|22/11/2026|22/11/2026|IVA COMISION|IVA POR COMISION|COM|0125|0.00|5.60|55909.40|880202|IVA COMISION MENSUAL"})
         Dim otro As String = IO.Path.ChangeExtension(archivo, "csv")
         IO.File.WriteAllText(otro, "")
+        Dim vacio As String = IO.Path.GetFullPath("edocta_vacio.txt")
+        IO.File.WriteAllText(vacio, "")
         Using s As New Sesion("usuarioa")
             Dim v As usrConciliacionVales = Abrir(s, #11/22/2026#)
             Assert.Equal({"1130001000102", "4010001000102", "2160001000102", "TOTALES"}, Columna(v, "CUENTA"))
@@ -111,6 +113,9 @@ Public Class ConciliacionValesTests
             s.Responder(Sub(f) Sesion.ElegirArchivo(f, archivo))
             s.Boton("Importar EC")
             Assert.Equal({"Archivo invalido! " & vbCr & "Seleccione el archivo Extensión txt!", "Estado de cuenta importado: 2 movimientos nuevos de 2."}, s.Mensajes)
+            s.Responder(Sub(f) Sesion.ElegirArchivo(f, vacio))
+            s.Boton("Importar EC")
+            Assert.StartsWith("Ha ocurrido el siguiente error al importar el archivo: ", s.Mensajes(2))
 
             v.dtFechaInicial.Value = #11/21/2026#
             v.dtFechaInicial.Value = #11/22/2026#
