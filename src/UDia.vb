@@ -28,9 +28,9 @@ Public Class UDia
 
             Else
 
-                ' Zero or negative counts show an empty link. The day label keeps whatever back
-                ' color it already had.
+                ' Zero or negative counts show an empty link, and the day label loses the red.
                 Label4.Text = ""
+                lbldia.ResetBackColor()
 
             End If
             Aplicar_Color()

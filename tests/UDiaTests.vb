@@ -18,6 +18,8 @@ Public Class UDiaTests
         Assert.Equal(2.0, dia.Pendientes)
         Assert.Equal(FormatNumber(2, 2), dia.Label4.Text)
         Assert.Equal(Color.Red, dia.lbldia.BackColor)
+        dia.Pendientes = 0
+        Assert.Equal(colorInicial, dia.lbldia.BackColor)
         dia.Terminados = 3
         dia.Cancelados = -1
         Assert.Equal(FormatNumber(3, 2), dia.Label5.Text)
